@@ -3,40 +3,6 @@ Partial Public Class Yatky_5DiceForm
 
 #Region "Variables"
 
-    ''' <summary>
-    ''' S1 to S3 are the player scores fed into the cash settlement. C1 to C3 are running cash
-    ''' balances kept as Decimal so the tenth-stake amounts stay exact.
-    ''' </summary>
-    Dim S2 As Integer
-    Dim S3 As Integer
-    Dim C2 As Decimal
-    Dim C3 As Decimal
-    Dim Dice2 As Integer
-    Dim Dice3 As Integer
-    Dim Dice4 As Integer
-    Dim Dice5 As Integer
-    Dim Dice6 As Integer
-    Dim DiceScore As Integer
-    ''' <summary>
-    ''' In Cash2, R1 and R2 are compared only with 1.
-    ''' </summary>
-    Dim KeepFlag As Integer
-    Dim R2 As Integer
-    ''' <summary>
-    ''' Y1 to Y6 hold each player's five-of-a-kind score as written by Button9.
-    ''' </summary>
-    Dim Y2 As Integer
-    Dim Y3 As Integer
-    Dim Y4 As Integer
-    Dim Y5 As Integer
-    Dim Y6 As Integer
-    ''' <summary>
-    ''' These hold the last value written to each category label: full house, chance, small
-    ''' straight, straight and five of a kind.
-    ''' </summary>
-    Dim LFH, LCH, LSS, LS, LY As Integer
-    Dim DiceRolled As String
-
 #End Region
 
 #Region "Controls"

@@ -22,12 +22,23 @@ Partial Public Class Yatky_5DiceForm
     ''' </summary>
     Dim L As String = " vede."
     Dim L1 As Integer = 0, L2 As Integer = 0, L3 As Integer = 0, L4 As Integer = 0, L5 As Integer = 0, L6 As Integer = 0
+    ''' <summary>
+    ''' These hold the last value written to each category label: full house, chance, small
+    ''' straight, straight and five of a kind.
+    ''' </summary>
     Dim L1P As Integer = 0, L2P As Integer = 0, L3K As Integer = 0, L4K As Integer = 0, LFH As Integer = 0, LSS As Integer = 0, LS As Integer = 0, LCH As Integer = 0, LY As Integer = 0
     Dim LastTurn As Integer = 0
     Dim Out1 As Integer = 0, Out2 As Integer = 0, Out3 As Integer = 0, Out4 As Integer = 0, Out5 As Integer = 0, Out6 As Integer = 0
     Dim PlayerNumber As Integer = My.Settings.Y5PlayerNo
+    ''' <summary>
+    ''' In Cash2, R1 and R2 are compared only with 1.
+    ''' </summary>
     Dim R1 As Integer = 1, R2 As Integer = 1, R3 As Integer = 1, R4 As Integer = 1, R5 As Integer = 1, R6 As Integer = 1
     Dim Roll As Integer = 0
+    ''' <summary>
+    ''' S1 to S3 are the player scores fed into the cash settlement. C1 to C3 are running cash
+    ''' balances kept as Decimal so the tenth-stake amounts stay exact.
+    ''' </summary>
     Dim S1 As Integer = 0, S2 As Integer = 0, S3 As Integer = 0, S4 As Integer = 0, S5 As Integer = 0, S6 As Integer = 0
     Dim score As Integer = 0
     Dim Score11 As Integer = 0, Score12 As Integer = 0, Score21 As Integer = 0, Score22 As Integer = 0, Score31 As Integer = 0, Score32 As Integer = 0, Score41 As Integer = 0, Score42 As Integer = 0, Score51 As Integer = 0, Score52 As Integer = 0, Score61 As Integer = 0, Score62 As Integer = 0
@@ -42,6 +53,9 @@ Partial Public Class Yatky_5DiceForm
     ''' </summary>
     Dim W As String = " je vítěz!"
     Dim W1 As Integer = 0, W2 As Integer = 0, W3 As Integer = 0, W4 As Integer = 0, W5 As Integer = 0, W6 As Integer = 0
+    ''' <summary>
+    ''' Y1 to Y6 hold each player's five-of-a-kind score as written by Button9.
+    ''' </summary>
     Dim Y1 As Integer = 0, Y2 As Integer = 0, Y3 As Integer = 0, Y4 As Integer = 0, Y5 As Integer = 0, Y6 As Integer = 0
 
     ''' <summary>

@@ -1,0 +1,3 @@
+Public Class Yatky_Form
+
+End Class
