@@ -174,6 +174,7 @@ Partial Public Class Dice10k_6DiceForm
             C6 = 1000
             lblCash6.Text = C6
         End If
+        C = 1000
     End Sub
 
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
@@ -198,6 +199,7 @@ Partial Public Class Dice10k_6DiceForm
             C6 = 100
             lblCash6.Text = C6
         End If
+        C = 100
     End Sub
 
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click

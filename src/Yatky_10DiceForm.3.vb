@@ -179,6 +179,7 @@ Partial Public Class Yatky_10DiceForm
         lblCash5.Text = C5
         C6 = 1000
         lblCash6.Text = C6
+        C = 1000
     End Sub
     ''' <summary>
     ''' Sets every balance to 100 for all six players, replacing whatever was shown before.
@@ -197,6 +198,7 @@ Partial Public Class Yatky_10DiceForm
         lblCash5.Text = C5
         C6 = 100
         lblCash6.Text = C6
+        C = 100
     End Sub
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click
         Help.ShowHelp(Me, DG2Help.HelpNamespace)

@@ -71,58 +71,58 @@ Partial Public Class Yatky_10DiceForm
             ' now clean statistic panels in Yahtzee Statistic form
 
             With Yatky_Form
-                .Y5N1.Text = ""
-                .Y5S1.Text = ""
-                .Y5D1.Text = ""
+                .Y10N1.Text = ""
+                .Y10S1.Text = ""
+                .Y10D1.Text = ""
 
-                .Y5N2.Text = ""
-                .Y5S2.Text = ""
-                .Y5D2.Text = ""
+                .Y10N2.Text = ""
+                .Y10S2.Text = ""
+                .Y10D2.Text = ""
 
-                .Y5N3.Text = ""
-                .Y5S3.Text = ""
-                .Y5D3.Text = ""
+                .Y10N3.Text = ""
+                .Y10S3.Text = ""
+                .Y10D3.Text = ""
 
-                .Y5N4.Text = ""
-                .Y5S4.Text = ""
-                .Y5D4.Text = ""
+                .Y10N4.Text = ""
+                .Y10S4.Text = ""
+                .Y10D4.Text = ""
 
-                .Y5N5.Text = ""
-                .Y5S5.Text = ""
-                .Y5D5.Text = ""
+                .Y10N5.Text = ""
+                .Y10S5.Text = ""
+                .Y10D5.Text = ""
 
-                .Y5N6.Text = ""
-                .Y5S6.Text = ""
-                .Y5D6.Text = ""
+                .Y10N6.Text = ""
+                .Y10S6.Text = ""
+                .Y10D6.Text = ""
 
             End With
 
             ' nakonec prepisu vsechny hodnoty one default values in settings file
 
             With My.Settings
-                .Y5N1 = ""
-                .Y5S1 = ""
-                .Y5D1 = ""
+                .Y10N1 = ""
+                .Y10S1 = ""
+                .Y10D1 = ""
 
-                .Y5N2 = ""
-                .Y5S2 = ""
-                .Y5D2 = ""
+                .Y10N2 = ""
+                .Y10S2 = ""
+                .Y10D2 = ""
 
-                .Y5N3 = ""
-                .Y5S3 = ""
-                .Y5D3 = ""
+                .Y10N3 = ""
+                .Y10S3 = ""
+                .Y10D3 = ""
 
-                .Y5N4 = ""
-                .Y5S4 = ""
-                .Y5D4 = ""
+                .Y10N4 = ""
+                .Y10S4 = ""
+                .Y10D4 = ""
 
-                .Y5N5 = ""
-                .Y5S5 = ""
-                .Y5D5 = ""
+                .Y10N5 = ""
+                .Y10S5 = ""
+                .Y10D5 = ""
 
-                .Y5N6 = ""
-                .Y5S6 = ""
-                .Y5D6 = ""
+                .Y10N6 = ""
+                .Y10S6 = ""
+                .Y10D6 = ""
 
             End With
 

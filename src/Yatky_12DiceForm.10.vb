@@ -99,55 +99,55 @@ Partial Public Class Yatky_12DiceForm
                 DataGridView1.RowCount = 7
 
                 With Yatky_Form
-                    .Y5N1.Text = ""
-                    .Y5S1.Text = ""
-                    .Y5D1.Text = ""
+                    .Y12N1.Text = ""
+                    .Y12S1.Text = ""
+                    .Y12D1.Text = ""
 
-                    .Y5N2.Text = ""
-                    .Y5S2.Text = ""
-                    .Y5D2.Text = ""
+                    .Y12N2.Text = ""
+                    .Y12S2.Text = ""
+                    .Y12D2.Text = ""
 
-                    .Y5N3.Text = ""
-                    .Y5S3.Text = ""
-                    .Y5D3.Text = ""
+                    .Y12N3.Text = ""
+                    .Y12S3.Text = ""
+                    .Y12D3.Text = ""
 
-                    .Y5N4.Text = ""
-                    .Y5S4.Text = ""
-                    .Y5D4.Text = ""
+                    .Y12N4.Text = ""
+                    .Y12S4.Text = ""
+                    .Y12D4.Text = ""
 
-                    .Y5N5.Text = ""
-                    .Y5S5.Text = ""
-                    .Y5D5.Text = ""
+                    .Y12N5.Text = ""
+                    .Y12S5.Text = ""
+                    .Y12D5.Text = ""
 
-                    .Y5N6.Text = ""
-                    .Y5S6.Text = ""
-                    .Y5D6.Text = ""
+                    .Y12N6.Text = ""
+                    .Y12S6.Text = ""
+                    .Y12D6.Text = ""
                 End With
 
                 With My.Settings
-                    .Y5N1 = ""
-                    .Y5S1 = ""
-                    .Y5D1 = ""
+                    .Y12N1 = ""
+                    .Y12S1 = ""
+                    .Y12D1 = ""
 
-                    .Y5N2 = ""
-                    .Y5S2 = ""
-                    .Y5D2 = ""
+                    .Y12N2 = ""
+                    .Y12S2 = ""
+                    .Y12D2 = ""
 
-                    .Y5N3 = ""
-                    .Y5S3 = ""
-                    .Y5D3 = ""
+                    .Y12N3 = ""
+                    .Y12S3 = ""
+                    .Y12D3 = ""
 
-                    .Y5N4 = ""
-                    .Y5S4 = ""
-                    .Y5D4 = ""
+                    .Y12N4 = ""
+                    .Y12S4 = ""
+                    .Y12D4 = ""
 
-                    .Y5N5 = ""
-                    .Y5S5 = ""
-                    .Y5D5 = ""
+                    .Y12N5 = ""
+                    .Y12S5 = ""
+                    .Y12D5 = ""
 
-                    .Y5N6 = ""
-                    .Y5S6 = ""
-                    .Y5D6 = ""
+                    .Y12N6 = ""
+                    .Y12S6 = ""
+                    .Y12D6 = ""
                 End With
                 ' Without Save the cleared settings hold only for this session and the old values
                 ' come back on the next launch.

@@ -199,6 +199,7 @@ Partial Public Class Yatky_12DiceForm
         C6 = 1000
         lblCash6.Text = C6
 
+        C = 1000
     End Sub
 
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
@@ -218,6 +219,7 @@ Partial Public Class Yatky_12DiceForm
         lblCash5.Text = C5
         C6 = 100
         lblCash6.Text = C6
+        C = 100
     End Sub
     ''' <summary>
     ''' Show help.

@@ -2,7 +2,7 @@ Partial Public Class Yatky_12DiceForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' After this only the roll button is usable. The five keep boxes and the keep button stay
+    ''' After this only the roll button is usable. The six keep boxes and the keep button stay
     ''' locked, and KeepFlag restarts at 1.
     ''' </summary>
     Public Sub ResetTurn()
@@ -15,6 +15,7 @@ Partial Public Class Yatky_12DiceForm
         chkKeep3.Enabled = False
         chkKeep4.Enabled = False
         chkKeep5.Enabled = False
+        chkKeep6.Enabled = False
         KeepFlag = 1
         lblWinner.Text = "První kolo."
         pbYatky.Visible = False

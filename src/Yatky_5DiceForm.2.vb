@@ -175,6 +175,7 @@ Partial Public Class Yatky_5DiceForm
         lblCash5.Text = C5
         C6 = 1000
         lblCash6.Text = C6
+        C = 1000
     End Sub
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
         ThousandMenu.Checked = False
@@ -191,6 +192,7 @@ Partial Public Class Yatky_5DiceForm
         lblCash5.Text = C5
         C6 = 100
         lblCash6.Text = C6
+        C = 100
     End Sub
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click
         Help.ShowHelp(Me, DG2Help.HelpNamespace)

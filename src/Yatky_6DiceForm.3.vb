@@ -211,6 +211,7 @@ Partial Public Class Yatky_6DiceForm
         C4 = 1000 : lblCash4.Text = C4
         C5 = 1000 : lblCash5.Text = C5
         C6 = 1000 : lblCash6.Text = C6
+        C = 1000
     End Sub ' ThousandMenu_Click
     '========================================
     ' If max money is Hundred
@@ -223,6 +224,7 @@ Partial Public Class Yatky_6DiceForm
         C4 = 100 : lblCash4.Text = C4
         C5 = 100 : lblCash5.Text = C5
         C6 = 100 : lblCash6.Text = C6
+        C = 100
     End Sub ' HundredMenu_Click
     '========================================
     ' Display help file

@@ -1,0 +1,46 @@
+''' <summary>
+''' Test helpers: reach the forms' private fields and methods, and answer Dialog1 when it opens.
+''' </summary>
+Module Fx
+    Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+
+    Function Forms() As ValvoRo.My.MyProject.MyForms
+        Return ValvoRo.My.MyProject.Forms
+    End Function
+
+    Function GetField(o As Object, name As String) As Object
+        Return o.GetType().GetField(name, Flags).GetValue(o)
+    End Function
+
+    Sub SetField(o As Object, name As String, value As Object)
+        Dim f = o.GetType().GetField(name, Flags)
+        f.SetValue(o, Convert.ChangeType(value, f.FieldType))
+    End Sub
+
+    Function GetProp(o As Object, name As String) As Object
+        Return o.GetType().GetProperty(name, Flags).GetValue(o, Nothing)
+    End Function
+
+    Function Run(o As Object, name As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
+    End Function
+
+    ''' <summary>Sets the dice fields Dice1, Dice2, … in order.</summary>
+    Sub SetDice(o As Object, ParamArray values() As Integer)
+        For i = 0 To values.Length - 1
+            SetField(o, "Dice" & (i + 1), values(i))
+        Next
+    End Sub
+
+    ''' <summary>The next Dialog1 that opens is answered with OK (True) or Cancel (False).</summary>
+    Sub Answer(ok As Boolean)
+        Dim t As New Timer() With {.Interval = 20}
+        AddHandler t.Tick, Sub(s, e)
+                               Dim d = Forms().Dialog1
+                               If Not d.Visible Then Return
+                               t.Dispose()
+                               If ok Then d.OK_Button.PerformClick() Else d.Cancel_Button.PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+End Module
