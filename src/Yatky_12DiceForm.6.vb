@@ -597,7 +597,7 @@ Partial Public Class Yatky_12DiceForm
         If R6 = 1 Then Tie = Tie + 1
         If Tie > 1 Then
             lblWinner.ForeColor = Color.Red
-            lblWinner.Text = "Tied Game."
+            lblWinner.Text = T
         End If
 
         '*********************************************************************************

@@ -21,6 +21,11 @@ Module Fx
         Return o.GetType().GetProperty(name, Flags).GetValue(o, Nothing)
     End Function
 
+    Function GetPropOrNothing(o As Object, name As String) As Object
+        Dim p = o.GetType().GetProperty(name, Flags)
+        Return If(p Is Nothing, Nothing, p.GetValue(o, Nothing))
+    End Function
+
     Function Run(o As Object, name As String, ParamArray args() As Object) As Object
         Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
     End Function
@@ -43,4 +48,20 @@ Module Fx
                            End Sub
         t.Start()
     End Sub
+    ''' <summary>A control of a form by its name.</summary>
+    Function Ctl(Of T)(f As Object, name As String) As T
+        Return DirectCast(GetProp(f, name), T)
+    End Function
+
+    ''' <summary>Closes every message box that opens while the test runs (the games end with one).</summary>
+    Function DismissMessageBoxes() As Timer
+        Dim t As New Timer() With {.Interval = 20}
+        AddHandler t.Tick, Sub(s, e)
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If f.GetType().Name.Contains("MessageBox") Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
 End Module
