@@ -1,0 +1,99 @@
+Imports ValvoRo
+
+''' <summary>The scoring, final round and cash rules of Dice 10K (menu buttons 1 and 2).</summary>
+Public Class Dice10kRulesTests
+
+    <Theory>
+    <InlineData(1, 1, 3, 1000)>
+    <InlineData(1, 1, 5, 4000)>
+    <InlineData(1, 3, 4, 600)>
+    <InlineData(1, 6, 5, 2400)>
+    <InlineData(1, 2, 2, 0)>
+    <InlineData(2, 2, 6, 1600)>
+    <InlineData(2, 6, 6, 4800)>
+    Sub MatchedDiceScore(button As Integer, face As Integer, count As Integer, expected As Integer)
+        Dim f = Dice10kTests.Open(button)
+        Run(f, "ComputeDiceScore", face, count)
+        Assert.Equal(expected, CInt(GetField(f, "MD")))
+        Assert.Equal(CStr(expected), Ctl(Of Label)(f, "lblMatchDice").Text)
+        Assert.True(Ctl(Of Button)(f, "btnKeep").Enabled)
+        f.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Sub KeptDiceLockAndFreeDiceOpen(button As Integer)
+        Dim f = Dice10kTests.Open(button)
+        Dim box = Function(i As Integer) Ctl(Of CheckBox)(f, "chkKeep" & i)
+        box(1).Checked = True : box(1).Enabled = True
+        box(2).Checked = False : box(2).Enabled = False
+        Run(f, "DisableCheckedBoxes")
+        Assert.False(box(1).Enabled)
+        Assert.True(box(2).Enabled)
+        f.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData("Straight", "123456", 1500)>
+    <InlineData("ThreePairs", "112233", 1000)>
+    <InlineData("Two3ofKind", "222555", 700)>
+    <InlineData("Two3ofKind", "111666", 1600)>
+    <InlineData("Straight", "123345", 0)>
+    <InlineData("ThreePairs", "112234", 0)>
+    Sub SixDiceCombinations(combination As String, dice As String, expected As Integer)
+        Dim f = Dice10kTests.Open(2)
+        SetField(f, "DiceRolled", dice)
+        SetField(f, "DiceCount", 6)
+        Run(f, combination)
+        Assert.Equal(expected, CInt(GetField(f, "MD")))
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Banks a score for a player as a pass does: the field, then the score label.</summary>
+    Shared Sub Bank(f As Form, player As Integer, score As Integer)
+        SetField(f, "S" & player, score)
+        Ctl(Of Label)(f, "lblScore" & player).Text = CStr(score)
+    End Sub
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Sub PassingTenThousandStartsTheFinalRound(button As Integer)
+        Dim f = Dice10kTests.Open(button)
+        Dim boxes = DismissMessageBoxes()
+        Bank(f, 1, 10150)
+        Assert.Equal(1, CInt(GetField(f, "LastTurn")))
+        Assert.Equal("Ann vede.", Ctl(Of Label)(f, "lblWinner").Text)
+        Bank(f, 2, 9800)
+        Assert.Equal("Ann je vítěz!", Ctl(Of Label)(f, "lblWinner").Text)
+        Assert.Equal("1", Ctl(Of Label)(f, "lblRank1").Text)
+        Assert.Equal("2", Ctl(Of Label)(f, "lblRank2").Text)
+        Assert.Equal("35", Ctl(Of Label)(f, "lblW1").Text)
+        Assert.Equal("-35", Ctl(Of Label)(f, "lblW2").Text)
+        boxes.Dispose()
+        f.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData(1, "ThousandMenu", 10)>
+    <InlineData(1, "HundredMenu", 100)>
+    <InlineData(2, "ThousandMenu", 10)>
+    <InlineData(2, "HundredMenu", 100)>
+    Sub CashSettlementSumsToZero(button As Integer, stake As String, divisor As Integer)
+        Dim f = Dice10kTests.Open(button)
+        Ctl(Of ToolStripMenuItem)(f, "ThreeMenu").PerformClick()
+        Ctl(Of ToolStripMenuItem)(f, stake).PerformClick()
+        Dim start = CDec(Ctl(Of Label)(f, "lblCash1").Text)
+        Bank(f, 1, 5000)
+        Bank(f, 2, 3000)
+        Bank(f, 3, 2000)
+        Run(f, "Cash")
+        Dim cash = Enumerable.Range(1, 3).Select(Function(i) CDec(Ctl(Of Label)(f, "lblCash" & i).Text)).ToArray()
+        Assert.Equal(3 * start, cash.Sum())
+        Assert.Equal(start + CDec(5000) / divisor, cash(0))
+        Assert.Equal(start - CDec(3000) / divisor, cash(2))
+        f.Dispose()
+    End Sub
+
+End Class
