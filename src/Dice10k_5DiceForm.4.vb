@@ -360,6 +360,12 @@ Partial Public Class Dice10k_5DiceForm
         SixMenu.Checked = False
     End Sub
     Sub ClearScores()
+        S1 = 0 : W1 = 0 : R1 = 1 : lblRank1.Text = R1
+        S2 = 0 : W2 = 0 : R2 = 1 : lblRank2.Text = R2
+        S3 = 0 : W3 = 0 : R3 = 1 : lblRank3.Text = R3
+        S4 = 0 : W4 = 0 : R4 = 1 : lblRank4.Text = R4
+        S5 = 0 : W5 = 0 : R5 = 1 : lblRank5.Text = R5
+        S6 = 0 : W6 = 0 : R6 = 1 : lblRank6.Text = R6
         lblScore1.Text = ""
         lblW1.Text = ""
         lblW1.ForeColor = Color.Red
@@ -378,12 +384,6 @@ Partial Public Class Dice10k_5DiceForm
         lblScore6.Text = ""
         lblW6.Text = ""
         lblW6.ForeColor = Color.Red
-        S1 = 0 : W1 = 0 : R1 = 1 : lblRank1.Text = R1
-        S2 = 0 : W2 = 0 : R2 = 1 : lblRank2.Text = R2
-        S3 = 0 : W3 = 0 : R3 = 1 : lblRank3.Text = R3
-        S4 = 0 : W4 = 0 : R4 = 1 : lblRank4.Text = R4
-        S5 = 0 : W5 = 0 : R5 = 1 : lblRank5.Text = R5
-        S6 = 0 : W6 = 0 : R6 = 1 : lblRank6.Text = R6
     End Sub
 
     Sub ComputeDiceScore(ByVal dice_number As Integer, ByVal dice_count As Integer)

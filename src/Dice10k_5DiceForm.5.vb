@@ -598,14 +598,13 @@ Partial Public Class Dice10k_5DiceForm
             FiveMenu.Enabled = False
             SixMenu.Enabled = False
         End If
-        ' Scores are cleared before the flags are reset. Each clear can fire a TextChanged
-        ' handler, but while LastTurn is 0 those handlers only call Rank.
+        ' LastTurn returns to 0 before the scores are cleared. Each clear can fire a TextChanged
+        ' handler, and while LastTurn is 0 those handlers only call Rank.
+        LastTurn = 0
         ClearScores()
 
         CurrentTurn = 1
-        ' LastTurn, Tie and all Out flags return to 0 so that no outcome from the last game
-        ' carries over.
-        LastTurn = 0
+        ' Tie and all Out flags return to 0 so that no outcome from the last game carries over.
         Tie = 0
         Out1 = 0
         Out2 = 0

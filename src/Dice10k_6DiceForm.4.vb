@@ -412,14 +412,6 @@ Partial Public Class Dice10k_6DiceForm
     ''' Resets every player's score, W value and rank for a new game.
     ''' </summary>
     Sub ClearScores()
-        ' lblW colours go back to red so that only the next winner's amount turns green in
-        ' Cash5 or Cash6.
-        lblScore1.Text = "" : lblW1.Text = "" : lblW1.ForeColor = Color.Red
-        lblScore2.Text = "" : lblW2.Text = "" : lblW2.ForeColor = Color.Red
-        lblScore3.Text = "" : lblW3.Text = "" : lblW3.ForeColor = Color.Red
-        lblScore4.Text = "" : lblW4.Text = "" : lblW4.ForeColor = Color.Red
-        lblScore5.Text = "" : lblW5.Text = "" : lblW5.ForeColor = Color.Red
-        lblScore6.Text = "" : lblW6.Text = "" : lblW6.ForeColor = Color.Red
         ' Every rank becomes 1, so all rank labels read "1" until ranks are set again. A
         ' settlement run before that would enter every winner block.
         S1 = 0 : W1 = 0 : R1 = 1 : lblRank1.Text = CStr(R1)
@@ -428,6 +420,14 @@ Partial Public Class Dice10k_6DiceForm
         S4 = 0 : W4 = 0 : R4 = 1 : lblRank4.Text = CStr(R4)
         S5 = 0 : W5 = 0 : R5 = 1 : lblRank5.Text = CStr(R5)
         S6 = 0 : W6 = 0 : R6 = 1 : lblRank6.Text = CStr(R6)
+        ' lblW colours go back to red so that only the next winner's amount turns green in
+        ' Cash5 or Cash6.
+        lblScore1.Text = "" : lblW1.Text = "" : lblW1.ForeColor = Color.Red
+        lblScore2.Text = "" : lblW2.Text = "" : lblW2.ForeColor = Color.Red
+        lblScore3.Text = "" : lblW3.Text = "" : lblW3.ForeColor = Color.Red
+        lblScore4.Text = "" : lblW4.Text = "" : lblW4.ForeColor = Color.Red
+        lblScore5.Text = "" : lblW5.Text = "" : lblW5.ForeColor = Color.Red
+        lblScore6.Text = "" : lblW6.Text = "" : lblW6.ForeColor = Color.Red
     End Sub
 
 

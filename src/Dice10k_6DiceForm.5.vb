@@ -836,11 +836,13 @@ Partial Public Class Dice10k_6DiceForm
             Me.SixMenu.Enabled = False
         End If
 
+        ' LastTurn returns to 0 first, so the score labels cleared here only re-rank and settle
+        ' no unfinished final round.
+        LastTurn = 0
         Call Me.ClearScores()
         ' CurrentTurn is set to 1 directly; going through IncrementPlayer would move it to seat 2
         ' instead.
         Me.CurrentTurn = 1
-        LastTurn = 0
         Tie = 0
         ' Every Out flag returns to 0, so no seat carries a play-off exclusion into the next game.
         Out1 = 0

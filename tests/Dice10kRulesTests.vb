@@ -76,6 +76,20 @@ Public Class Dice10kRulesTests
     End Sub
 
     <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Sub NewGameInTheFinalRoundSettlesNothing(button As Integer)
+        Dim f = Dice10kTests.Open(button)
+        Bank(f, 2, 6000)
+        Bank(f, 1, 10150)
+        Ctl(Of ToolStripMenuItem)(f, "NewGameMenu").PerformClick()
+        Assert.Equal("1000", Ctl(Of Label)(f, "lblCash1").Text)
+        Assert.Equal("1000", Ctl(Of Label)(f, "lblCash2").Text)
+        Assert.Equal(0, CInt(GetField(f, "LastTurn")))
+        f.Dispose()
+    End Sub
+
+    <Theory>
     <InlineData(1, "ThousandMenu", 10)>
     <InlineData(1, "HundredMenu", 100)>
     <InlineData(2, "ThousandMenu", 10)>
