@@ -80,7 +80,7 @@ Partial Class About
         Me.MinimizeBox = False
         Me.Name = "About"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "O programu"
         Me.ResumeLayout(False)
 

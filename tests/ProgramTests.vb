@@ -18,6 +18,19 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Sub TrialExpiryResetsSettingsAndCloses()
+        Dim menu = Forms().Main_Form
+        menu.Show()
+        ValvoRo.My.MySettings.Default.D5GameNo = 7
+        Dim boxes = DismissMessageBoxes()
+        Run(menu, "GTimer_Tick", menu.GTimer, EventArgs.Empty)
+        boxes.Dispose()
+        Assert.False(menu.GTimer.Enabled)
+        Assert.Equal(0, ValvoRo.My.MySettings.Default.D5GameNo)
+        Assert.False(menu.Visible)
+    End Sub
+
+    <Fact>
     Sub ExitButtonPlaysGoodbyeAndCloses()
         Dim menu = Forms().Main_Form
         menu.Show()
