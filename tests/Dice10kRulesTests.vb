@@ -12,7 +12,7 @@ Public Class Dice10kRulesTests
     <InlineData(2, 2, 6, 1600)>
     <InlineData(2, 6, 6, 4800)>
     Sub MatchedDiceScore(button As Integer, face As Integer, count As Integer, expected As Integer)
-        Dim f = Dice10kTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Run(f, "ComputeDiceScore", face, count)
         Assert.Equal(expected, CInt(GetField(f, "MD")))
         Assert.Equal(CStr(expected), Ctl(Of Label)(f, "lblMatchDice").Text)
@@ -24,7 +24,7 @@ Public Class Dice10kRulesTests
     <InlineData(1)>
     <InlineData(2)>
     Sub KeptDiceLockAndFreeDiceOpen(button As Integer)
-        Dim f = Dice10kTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Dim box = Function(i As Integer) Ctl(Of CheckBox)(f, "chkKeep" & i)
         box(1).Checked = True : box(1).Enabled = True
         box(2).Checked = False : box(2).Enabled = False
@@ -42,7 +42,7 @@ Public Class Dice10kRulesTests
     <InlineData("Straight", "123345", 0)>
     <InlineData("ThreePairs", "112234", 0)>
     Sub SixDiceCombinations(combination As String, dice As String, expected As Integer)
-        Dim f = Dice10kTests.Open(2)
+        Dim f = OpenWithTwoPlayers(2)
         SetField(f, "DiceRolled", dice)
         SetField(f, "DiceCount", 6)
         Run(f, combination)
@@ -60,7 +60,7 @@ Public Class Dice10kRulesTests
     <InlineData(1)>
     <InlineData(2)>
     Sub PassingTenThousandStartsTheFinalRound(button As Integer)
-        Dim f = Dice10kTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Dim boxes = DismissMessageBoxes()
         Bank(f, 1, 10150)
         Assert.Equal(1, CInt(GetField(f, "LastTurn")))
@@ -79,7 +79,7 @@ Public Class Dice10kRulesTests
     <InlineData(1)>
     <InlineData(2)>
     Sub NewGameInTheFinalRoundSettlesNothing(button As Integer)
-        Dim f = Dice10kTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Bank(f, 2, 6000)
         Bank(f, 1, 10150)
         Ctl(Of ToolStripMenuItem)(f, "NewGameMenu").PerformClick()
@@ -95,7 +95,7 @@ Public Class Dice10kRulesTests
     <InlineData(2, "ThousandMenu", 10)>
     <InlineData(2, "HundredMenu", 100)>
     Sub CashSettlementSumsToZero(button As Integer, stake As String, divisor As Integer)
-        Dim f = Dice10kTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of ToolStripMenuItem)(f, "ThreeMenu").PerformClick()
         Ctl(Of ToolStripMenuItem)(f, stake).PerformClick()
         Dim start = CDec(Ctl(Of Label)(f, "lblCash1").Text)

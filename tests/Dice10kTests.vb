@@ -2,19 +2,6 @@ Imports ValvoRo
 
 Public Class Dice10kTests
 
-    ''' <summary>Opens a Dice 10K game from the menu with two named players.</summary>
-    Shared Function Open(button As Integer) As Form
-        ValvoRo.My.MySettings.Default.Reset()
-        Dim menu = Forms().Main_Form
-        menu.Show()
-        Ctl(Of Button)(menu, "Button" & button).PerformClick()
-        Dim f As Form = Application.OpenForms.Cast(Of Form)().Last()
-        Ctl(Of ToolStripMenuItem)(f, "TwoMenu").PerformClick()
-        Ctl(Of TextBox)(f, "txtName1").Text = "Ann"
-        Ctl(Of TextBox)(f, "txtName2").Text = "Bob"
-        Return f
-    End Function
-
     ''' <summary>Keeps a die by clicking its box, as a player does.</summary>
     Shared Sub ClickBox(f As Form, i As Integer)
         Dim box = Ctl(Of CheckBox)(f, "chkKeep" & i)
@@ -39,7 +26,7 @@ Public Class Dice10kTests
     End Sub
 
     Shared Sub PlayWholeGame(button As Integer, dice As Integer)
-        Dim f = Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Dim boxes = DismissMessageBoxes()
         Dim turns = 0
         Do Until Ctl(Of Label)(f, "lblPlayersTurn").Text = "Hra končí." Or turns = 3000

@@ -64,4 +64,21 @@ Module Fx
         t.Start()
         Return t
     End Function
+    ''' <summary>Opens a game by its button on the menu (1 to 6), as a player does.</summary>
+    Function OpenGame(button As Integer) As Form
+        Dim menu = Forms().Main_Form
+        menu.Show()
+        Ctl(Of Button)(menu, "Button" & button).PerformClick()
+        Return Application.OpenForms.Cast(Of Form)().Last()
+    End Function
+
+    ''' <summary>Opens a game afresh with two named players, Ann and Bob.</summary>
+    Function OpenWithTwoPlayers(button As Integer) As Form
+        ValvoRo.My.MySettings.Default.Reset()
+        Dim f = OpenGame(button)
+        Ctl(Of ToolStripMenuItem)(f, "TwoMenu").PerformClick()
+        Ctl(Of TextBox)(f, "txtName1").Text = "Ann"
+        Ctl(Of TextBox)(f, "txtName2").Text = "Bob"
+        Return f
+    End Function
 End Module

@@ -3,13 +3,6 @@ Imports ValvoRo
 ''' <summary>The menus every game shares, and a saved game coming back after a restart.</summary>
 Public Class MenuTests
 
-    Shared Function Open(button As Integer) As Form
-        Dim menu = Forms().Main_Form
-        menu.Show()
-        Ctl(Of Button)(menu, "Button" & button).PerformClick()
-        Return Application.OpenForms.Cast(Of Form)().Last()
-    End Function
-
     Shared Sub Click(f As Form, item As String)
         Ctl(Of ToolStripMenuItem)(f, item).PerformClick()
     End Sub
@@ -24,7 +17,7 @@ Public Class MenuTests
     Sub MenusWorkAndASavedGameComesBack(button As Integer, key As String)
         Dim settings = ValvoRo.My.MySettings.Default
         settings.Reset()
-        Dim f = Open(button)
+        Dim f = OpenGame(button)
         Dim boxes = DismissMessageBoxes()
 
         ' Hráči: three players show three rows.
@@ -73,7 +66,7 @@ Public Class MenuTests
 
         ' After a restart the game opens as it was saved.
         settings.Reload()
-        f = Open(button)
+        f = OpenGame(button)
         Assert.True(Ctl(Of ToolStripMenuItem)(f, "ThreeMenu").Checked)
         Assert.True(Ctl(Of ToolStripMenuItem)(f, "HundredMenu").Checked)
         Assert.Equal("100", Ctl(Of Label)(f, "lblCash3").Text)

@@ -4,7 +4,7 @@ Imports ValvoRo
 Public Class YatkyDiceTests
 
     Shared Function RollAndKeepAll(button As Integer) As Form
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of Button)(f, "btnRoll").PerformClick()
         Dim keep = Ctl(Of Button)(f, "btnKeep")
         If keep.Enabled Then keep.PerformClick()
@@ -31,7 +31,7 @@ Public Class YatkyDiceTests
 
     <Fact>
     Sub TenDiceClickOnAWhiteDieFlipsItsOpenBox()
-        Dim f = YatkyTests.Open(5)
+        Dim f = OpenWithTwoPlayers(5)
         Dim box = Ctl(Of CheckBox)(f, "chkKeep2")
         Dim die = Ctl(Of PictureBox)(f, "imgDice2")
         Run(f, "imgDice2_Click", die, EventArgs.Empty)
@@ -48,7 +48,7 @@ Public Class YatkyDiceTests
 
     <Fact>
     Sub TwelveDiceKeepBoxSixIsLockedBetweenTurns()
-        Dim f = YatkyTests.Open(6)
+        Dim f = OpenWithTwoPlayers(6)
         Ctl(Of ToolStripMenuItem)(f, "NewGameMenu").PerformClick()
         Assert.False(Enumerable.Range(1, 6).Any(Function(i) Ctl(Of CheckBox)(f, "chkKeep" & i).Enabled))
         f.Dispose()

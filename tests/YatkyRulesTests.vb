@@ -22,7 +22,7 @@ Public Class YatkyRulesTests
     End Function
 
     Shared Function OpenAlone(button As Integer) As Form
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of ToolStripMenuItem)(f, "OneMenu").PerformClick()
         Return f
     End Function
@@ -33,7 +33,7 @@ Public Class YatkyRulesTests
     <InlineData(5)>
     <InlineData(6)>
     Sub RanksFollowScoreChangesWithTies(button As Integer)
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of ToolStripMenuItem)(f, "SixMenu").PerformClick()
         Dim scores = {50, 80, 80, 20, 50, 10}
         For i = 1 To 6
@@ -93,7 +93,7 @@ Public Class YatkyRulesTests
     <InlineData(5)>
     <InlineData(6)>
     Sub TurnsWrapAndSkipPlayersOut(button As Integer)
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of ToolStripMenuItem)(f, "ThreeMenu").PerformClick()
         Dim current = Function() Enumerable.Range(1, 6).Single(Function(i) Ctl(Of Label)(f, "lblPlayer" & i).Enabled)
         Assert.Equal(1, current())
@@ -114,7 +114,7 @@ Public Class YatkyRulesTests
     <InlineData(5, "ThousandMenu", 1)>
     <InlineData(6, "HundredMenu", 10)>
     Sub CashSettlementSumsToZero(button As Integer, stake As String, divisor As Integer)
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Ctl(Of ToolStripMenuItem)(f, "ThreeMenu").PerformClick()
         Ctl(Of ToolStripMenuItem)(f, stake).PerformClick()
         Dim start = CDec(Ctl(Of Label)(f, "lblCash1").Text)
@@ -138,7 +138,7 @@ Public Class YatkyRulesTests
     <InlineData(6, "Y12", "Y5")>
     Sub HiScoreResetClearsOnlyItsOwnTable(button As Integer, own As String, other As String)
         Dim settings = ValvoRo.My.MySettings.Default
-        Dim f = YatkyTests.Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Dim table = Forms().Yatky_Form
         For Each key In {own, other}
             settings(key & "N1") = "Eva"

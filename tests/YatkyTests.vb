@@ -2,19 +2,6 @@ Imports ValvoRo
 
 Public Class YatkyTests
 
-    ''' <summary>Opens a Yatky game from the menu, as a player does, with two named players.</summary>
-    Shared Function Open(button As Integer) As Form
-        ValvoRo.My.MySettings.Default.Reset()
-        Dim menu = Forms().Main_Form
-        menu.Show()
-        Ctl(Of Button)(menu, "Button" & button).PerformClick()
-        Dim f As Form = Application.OpenForms.Cast(Of Form)().Last()
-        Ctl(Of ToolStripMenuItem)(f, "TwoMenu").PerformClick()
-        Ctl(Of TextBox)(f, "txtName1").Text = "Ann"
-        Ctl(Of TextBox)(f, "txtName2").Text = "Bob"
-        Return f
-    End Function
-
     Shared ReadOnly CategoryButtons As String() = {"btn1", "btn2", "btn3", "btn4", "btn5", "btn6", "Button1", "Button2", "Button3", "Button4", "Button5", "Button6", "Button7", "Button8", "Button9"}
 
     ''' <summary>One turn: roll, keep all, drop a die where the game asks for it, score the first open category.</summary>
@@ -37,7 +24,7 @@ Public Class YatkyTests
     End Sub
 
     Shared Sub PlayWholeGame(button As Integer)
-        Dim f = Open(button)
+        Dim f = OpenWithTwoPlayers(button)
         Dim boxes = DismissMessageBoxes()
         For turn = 1 To 30
             PlayTurn(f)
