@@ -30,13 +30,6 @@ Module Fx
         Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
     End Function
 
-    ''' <summary>Sets the dice fields Dice1, Dice2, … in order.</summary>
-    Sub SetDice(o As Object, ParamArray values() As Integer)
-        For i = 0 To values.Length - 1
-            SetField(o, "Dice" & (i + 1), values(i))
-        Next
-    End Sub
-
     ''' <summary>The next Dialog1 that opens is answered with OK (True) or Cancel (False).</summary>
     Sub Answer(ok As Boolean)
         Dim t As New Timer() With {.Interval = 20}
