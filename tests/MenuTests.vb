@@ -82,4 +82,19 @@ Public Class MenuTests
         settings.Reset()
     End Sub
 
+    <Fact>
+    Sub SavingOneGameKeepsTheOtherGamesSaved()
+        Dim settings = ValvoRo.My.MySettings.Default
+        settings.Reset()
+        Dim f = OpenGame(4)
+        Click(f, "ThreeMenu")
+        Click(f, "SaveMenu")
+        settings.Reload()
+        Assert.Equal(3, settings.Y6PlayerNo)
+        Assert.Equal("1000", settings.D5Cash1)
+        Assert.Equal(6, settings.D5PlayerNo)
+        f.Dispose()
+        settings.Reset()
+    End Sub
+
 End Class
