@@ -562,6 +562,9 @@ Partial Public Class Dice10k_5DiceForm
             ' An empty total means nothing was banked, so the turn does not pass here.
             If lblTotalScore.Text = "" Then Exit Sub 'the appearance of a 'bust' will also prevent the user from passing
             S1 = S1 + TS 'if he already accumulated a tally 
+            ' A last seat's final turn that banks nothing changes no label and so raises no
+            ' TextChanged; its handler is run here instead, to end the game.
+            If PlayerNumber = 1 And LastTurn = 1 And lblScore1.Text = CStr(S1) Then lblScore1_TextChanged(lblScore1, EventArgs.Empty)
             lblScore1.Text = S1
             ' When the last seat is player 1 on the final round, the game stops here without
             ' passing the turn.
@@ -584,6 +587,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text = "" Then Exit Sub 'the appearance of a 'bust' will also prevent the user from passing
             S2 = S2 + TS 'if he already accumulated a tally 
+            If PlayerNumber = 2 And LastTurn = 1 And lblScore2.Text = CStr(S2) Then lblScore2_TextChanged(lblScore2, EventArgs.Empty)
             lblScore2.Text = S2
             If PlayerNumber = 2 And LastTurn = 1 Then Exit Sub
             If lblPlayersTurn.Text = "Hra končí." Then Exit Sub
@@ -600,6 +604,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text = "" Then Exit Sub 'the appearance of a 'bust' will also prevent the user from passing
             S3 = S3 + TS 'if he already accumulated a tally 
+            If PlayerNumber = 3 And LastTurn = 1 And lblScore3.Text = CStr(S3) Then lblScore3_TextChanged(lblScore3, EventArgs.Empty)
             lblScore3.Text = S3
             If PlayerNumber = 3 And LastTurn = 1 Then Exit Sub
             If lblPlayersTurn.Text = "Hra končí." Then Exit Sub
@@ -616,6 +621,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text = "" Then Exit Sub 'the appearance of a 'bust' will also prevent the user from passing
             S4 = S4 + TS 'if he already accumulated a tally 
+            If PlayerNumber = 4 And LastTurn = 1 And lblScore4.Text = CStr(S4) Then lblScore4_TextChanged(lblScore4, EventArgs.Empty)
             lblScore4.Text = S4
             If PlayerNumber = 4 And LastTurn = 1 Then Exit Sub
             If lblPlayersTurn.Text = "Hra končí." Then Exit Sub
@@ -632,6 +638,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text = "" Then Exit Sub 'the appearance of a 'bust' will also prevent the user from passing
             S5 = S5 + TS 'if he already accumulated a tally 
+            If PlayerNumber = 5 And LastTurn = 1 And lblScore5.Text = CStr(S5) Then lblScore5_TextChanged(lblScore5, EventArgs.Empty)
             lblScore5.Text = S5
             If PlayerNumber = 5 And LastTurn = 1 Then Exit Sub
             If lblPlayersTurn.Text = "Hra končí." Then Exit Sub
@@ -651,6 +658,7 @@ Partial Public Class Dice10k_5DiceForm
                 'if lblTotalScore remains empty then it is a forced pass - this will happen when a player busts.
                 'if it remains empty then the increment player suboutine will be called and also the reset turn.
                 S6 = S6 + TS 'if he already accumulated a tally 
+                If PlayerNumber = 6 And LastTurn = 1 And lblScore6.Text = CStr(S6) Then lblScore6_TextChanged(lblScore6, EventArgs.Empty)
                 lblScore6.Text = S6
                 ' Seat 6 sets LastTurn itself when its banked score reaches 10,000.
                 If S6 >= 10000 Then LastTurn = 1
@@ -674,7 +682,7 @@ Partial Public Class Dice10k_5DiceForm
     Sub lblScore1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lblScore1.TextChanged
         ' Rank runs before the game-over check, so ranks stay current even after the game ends.
         ' The handler only fires when the text actually changes, so banking 0 points does not
-        ' re-rank.
+        ' re-rank, except on the last seat's final turn, where Player1 to Player6 run it.
         Rank()
 
         If lblPlayersTurn.Text = "Hra končí." Then Exit Sub

@@ -184,6 +184,9 @@ Partial Public Class Dice10k_6DiceForm
             If Me.lblTotalScore.Text = "" Then
             Else
                 S1 = S1 + TS
+                ' A last seat's final turn that banks nothing changes no label and so raises no
+                ' TextChanged; its handler is run here instead, to end the game.
+                If Me.PlayerNumber = 1 And Me.LastTurn = 1 And lblScore1.Text = CStr(S1) Then Call Me.lblScore1_TextChanged(lblScore1, EventArgs.Empty)
                 ' Assigning the label runs lblScore1_TextChanged at once, before the lines below,
                 ' so an end of game it declares is already in the status text when it is checked.
                 ' The Integer becomes text implicitly, which needs Option Strict Off.
@@ -218,6 +221,7 @@ Partial Public Class Dice10k_6DiceForm
             If Me.lblTotalScore.Text = "" Then
             Else
                 S2 = S2 + TS
+                If Me.PlayerNumber = 2 And Me.LastTurn = 1 And lblScore2.Text = CStr(S2) Then Call Me.lblScore2_TextChanged(lblScore2, EventArgs.Empty)
                 lblScore2.Text = S2
                 If Me.PlayerNumber = 2 And Me.LastTurn = 1 Then
                 Else
@@ -243,6 +247,7 @@ Partial Public Class Dice10k_6DiceForm
             If Me.lblTotalScore.Text = "" Then
             Else
                 S3 = S3 + TS
+                If Me.PlayerNumber = 3 And Me.LastTurn = 1 And lblScore3.Text = CStr(S3) Then Call Me.lblScore3_TextChanged(lblScore3, EventArgs.Empty)
                 lblScore3.Text = S3
                 If Me.PlayerNumber = 3 And Me.LastTurn = 1 Then
                 Else
@@ -268,6 +273,7 @@ Partial Public Class Dice10k_6DiceForm
             If Me.lblTotalScore.Text = "" Then
             Else
                 S4 = S4 + TS
+                If Me.PlayerNumber = 4 And Me.LastTurn = 1 And lblScore4.Text = CStr(S4) Then Call Me.lblScore4_TextChanged(lblScore4, EventArgs.Empty)
                 lblScore4.Text = S4
 
                 If Me.PlayerNumber = 4 And Me.LastTurn = 1 Then
@@ -295,6 +301,7 @@ Partial Public Class Dice10k_6DiceForm
             Else
 
                 S5 = S5 + TS
+                If Me.PlayerNumber = 5 And Me.LastTurn = 1 And lblScore5.Text = CStr(S5) Then Call Me.lblScore5_TextChanged(lblScore5, EventArgs.Empty)
                 lblScore5.Text = S5
 
                 If Me.PlayerNumber = 5 And Me.LastTurn = 1 Then
@@ -327,6 +334,7 @@ Partial Public Class Dice10k_6DiceForm
             Else
 
                 S6 = S6 + TS
+                If Me.PlayerNumber = 6 And Me.LastTurn = 1 And lblScore6.Text = CStr(S6) Then Call Me.lblScore6_TextChanged(lblScore6, EventArgs.Empty)
                 lblScore6.Text = S6
                 If S6 >= 10000 Then
                     LastTurn = 1

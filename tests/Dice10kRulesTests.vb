@@ -75,6 +75,33 @@ Public Class Dice10kRulesTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Ends the active seat's turn with a pass: a bust (lost amount "0") or a banked total.</summary>
+    Shared Sub Pass(f As Form, total As Integer, bust As Boolean)
+        SetField(f, "TS", total)
+        Ctl(Of Label)(f, "lblTotalScore").Text = CStr(total)
+        If bust Then Ctl(Of Label)(f, "lblLostAmount").Text = "0"
+        Ctl(Of Button)(f, "btnPass").Enabled = True
+        Ctl(Of Button)(f, "btnPass").PerformClick()
+    End Sub
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Sub LastSeatBustingEndsTheFinalRound(button As Integer)
+        Dim f = OpenWithTwoPlayers(button)
+        Dim boxes = DismissMessageBoxes()
+        Bank(f, 2, 6000)
+        Pass(f, 10250, False)
+        Assert.Equal("Ann vede.", Ctl(Of Label)(f, "lblWinner").Text)
+        Pass(f, 0, True)
+        boxes.Dispose()
+        Assert.Equal("Ann je vítěz!", Ctl(Of Label)(f, "lblWinner").Text)
+        Assert.Equal("Hra končí.", Ctl(Of Label)(f, "lblPlayersTurn").Text)
+        Assert.Equal("1425", Ctl(Of Label)(f, "lblCash1").Text)
+        Assert.Equal("575", Ctl(Of Label)(f, "lblCash2").Text)
+        f.Dispose()
+    End Sub
+
     <Theory>
     <InlineData(1)>
     <InlineData(2)>

@@ -32,11 +32,6 @@ Public Class Dice10kTests
         Do Until Ctl(Of Label)(f, "lblPlayersTurn").Text = "Hra končí." Or turns = 3000
             PlayTurn(f, dice)
             turns += 1
-            ' A last seat that busts in the final round banks nothing, its score label does not
-            ' change and the game cannot end; start a new game then.
-            If CInt(GetField(f, "LastTurn")) = 1 And CInt(GetField(f, "KeepFlag")) = 0 And Not Ctl(Of Button)(f, "btnPass").Enabled Then
-                Ctl(Of ToolStripMenuItem)(f, "NewGameMenu").PerformClick()
-            End If
         Loop
         boxes.Dispose()
         Assert.Equal("Hra končí.", Ctl(Of Label)(f, "lblPlayersTurn").Text)
