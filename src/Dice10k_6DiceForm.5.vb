@@ -570,6 +570,12 @@ Partial Public Class Dice10k_6DiceForm
                         Call Me.Winner()
                     Else
                         If R4 = 1 Then
+                            If S4 > S1 Then
+                                Out1 = 1
+                            End If
+                            If S4 > S2 Then
+                                Out2 = 1
+                            End If
                             If S4 > S3 Then
                                 Out3 = 1
                             End If
@@ -583,7 +589,7 @@ Partial Public Class Dice10k_6DiceForm
                             End If
                         Else
                             If R4 > 1 Then
-                                If S1 <> S2 Or S1 <> S3 Or S2 <> S3 Then
+                                If Not ((S1 = S2 And S1 >= S3) Or (S1 = S3 And S1 >= S2) Or (S2 = S3 And S2 >= S1)) Then
                                     Call Me.Winner()
                                 Else
                                     If S1 = S2 And S4 < S1 Then
@@ -679,7 +685,7 @@ Partial Public Class Dice10k_6DiceForm
                             End If
                         Else
                             If R5 > 1 Then
-                                If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Then
+                                If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Or S3 = S4 Then
                                     Call Me.TiedGame()
                                 Else
                                     If S1 <> S2 Or S1 <> S3 Or S1 <> S4 Or S2 <> S3 Or S2 <> S4 Then
@@ -762,7 +768,7 @@ Partial Public Class Dice10k_6DiceForm
                 If Me.PlayerNumber = 6 Then
                     If S1 <> S2 And S1 <> S3 And S1 <> S4 And S1 <> S5 And S1 <> S6 And S2 <> S3 _
                     And S2 <> S4 And S2 <> S5 And S2 <> S6 And S3 <> S4 And S3 <> S5 And S3 <> S6 _
-                    And S4 <> S5 And S4 <> S6 Then
+                    And S4 <> S5 And S4 <> S6 And S5 <> S6 Then
                         Call Me.Winner()
                     Else
                         If R6 = 1 Then
