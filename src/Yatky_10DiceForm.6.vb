@@ -281,7 +281,7 @@ Partial Public Class Yatky_10DiceForm
         S5 = 0 : W5 = 0 : R5 = 1 : lblRank5.Text = R5
         S6 = 0 : W6 = 0 : R6 = 1 : lblRank6.Text = R6
 
-        Y1 = Y2 = Y3 = Y4 = Y5 = Y6 = 0
+        Y1 = 0 : Y2 = 0 : Y3 = 0 : Y4 = 0 : Y5 = 0 : Y6 = 0
     End Sub
 
     ''' <summary>
