@@ -117,16 +117,17 @@ Partial Public Class Yatky_10DiceForm
             My.Computer.Audio.Play(My.Resources.reville, AudioPlayMode.WaitToComplete)
         End If
     End Sub
+    Private Shared diceSeeded As Boolean = False
     ' Roll dice white
     Public Function RollDice() As Integer
-        Randomize()
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         ' Rnd returns a value from 0 up to but not including 1, so the result is 1 to 6; e.g. 0.5
-        ' gives Int(4) = 4. Randomize reseeds from the system timer on every call.
+        ' gives Int(4) = 4. Randomize seeds from the system timer once, on the first roll.
         RollDice = Int(6 * Rnd() + 1)
     End Function
     ' Roll dice red
     Public Function RollDiceRed() As Integer
-        Randomize()
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         ' Same range and seeding as the white die.
         RollDiceRed = Int(6 * Rnd() + 1)
     End Function
