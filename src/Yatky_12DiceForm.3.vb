@@ -159,7 +159,7 @@ Partial Public Class Yatky_12DiceForm
 
         End If
 
-        If Joker > 0 Then DiceScore = A + B
+        If Joker > 0 Then DiceScore = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6 + Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12
 
 
         F = DiceScore
