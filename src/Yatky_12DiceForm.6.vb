@@ -265,10 +265,10 @@ Partial Public Class Yatky_12DiceForm
                 imgDice6.Image = My.Resources.Dice1
                 Dice6 = 1
             Case 2
-                imgDice5.Image = My.Resources.Dice2
+                imgDice6.Image = My.Resources.Dice2
                 Dice6 = 2
             Case 3
-                imgDice5.Image = My.Resources.Dice3
+                imgDice6.Image = My.Resources.Dice3
                 Dice6 = 3
             Case 4
                 imgDice6.Image = My.Resources.Dice4
