@@ -111,7 +111,7 @@ Partial Public Class Yatky_5DiceForm
             ' distinct. Removing one copy leaves four distinct faces. The targets 10, 14 and 18
             ' are the sums of 1-4, 2-5 and 3-6, e.g. 2,3,3,4,5 gives 17 - 3 = 14 and scores 30.
             SSmallScore = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 - SSmallh
-            If SSmallScore = 10 Or SSmallScore = 14 Then
+            If SSmallScore = 10 Or (SSmallScore = 14 And InStr(DiceRolled, "1") = 0) Then
                 DiceScore = 30
                 LSS = 30
             ElseIf SSmallScore = 18 Then
@@ -168,9 +168,9 @@ Partial Public Class Yatky_5DiceForm
         Dim Value1, Value2, Counter As Integer
         Dim SSBig, SSBigHit, SSBigScore As Integer
         DiceRolled = Dice1 & Dice2 & Dice3 & Dice4 & Dice5
-        ' SSBig can reach 4 only when Counter is 1, because only position 1 has four dice after
-        ' it. It means Dice1 differs from all four others. The sum test then accepts 15 (1-5) or
-        ' 20 (2-6).
+        ' SSBig counts the dice after position Counter that differ from it. The loop leaves early
+        ' when any of them matches, so Counter reaches 6 only when all five dice differ. The sum
+        ' test then accepts 15 (1-5) or 20 (2-6).
         For Counter = 1 To 5
             SSBig = 0
             SSBigHit = Mid(DiceRolled, Counter, 1)
@@ -180,9 +180,9 @@ Partial Public Class Yatky_5DiceForm
                     SSBig = SSBig + 1
                 End If
             Next
-            If SSBig = 4 Then Exit For
+            If SSBig <> 5 - Counter Then Exit For
         Next
-        If SSBig = 4 Then
+        If Counter = 6 Then
             SSBigScore = Dice1 + Dice2 + Dice3 + Dice4 + Dice5
         End If
         If SSBigScore = 15 Or SSBigScore = 20 Or Joker >= 1 Then
