@@ -206,12 +206,13 @@ Partial Public Class Dice10k_5DiceForm
 
         Return intcol
     End Function
+    Private Shared diceSeeded As Boolean = False
     Public Function RollDice() As Integer
 
-        ' Randomize reseeds from the system timer on every call. Rnd returns a value in [0, 1), so
-        ' 6 * Rnd() + 1 lies in [1, 7) and Int truncates it to 1 through 6. For example, Rnd() =
-        ' 0.5 gives Int(4.0) = 4, and 0.99 gives Int(6.94) = 6.
-        Randomize()
+        ' Randomize seeds from the system timer once, on the first roll. Rnd returns a value in
+        ' [0, 1), so 6 * Rnd() + 1 lies in [1, 7) and Int truncates it to 1 through 6. For example,
+        ' Rnd() = 0.5 gives Int(4.0) = 4, and 0.99 gives Int(6.94) = 6.
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         Dim dice As Integer
         dice = Int((6 * Rnd()) + 1)
         Return dice

@@ -261,12 +261,13 @@ Partial Public Class Dice10k_6DiceForm
 
         Return number
     End Function
+    Private Shared diceSeeded As Boolean = False
     Public Function RollDice() As Integer
 
         Dim RollNumber As Integer
 
         'Rolls one dice
-        Randomize()
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         ' Rnd returns a value in [0, 1), so 6 * Rnd() + 1 lies in [1, 7) and Int gives 1 to 6. For
         ' example, Rnd = 0.999 gives 6.994, which becomes 6.
         RollNumber = Int((6 * Rnd()) + 1)

@@ -126,12 +126,14 @@ Partial Public Class Yatky_12DiceForm
         End If
     End Sub
 
+    Private Shared diceSeeded As Boolean = False
     ''' <summary>
     ''' Rnd returns a value in [0, 1), so 6 * Rnd() + 1 lies in [1, 7) and Int gives 1 to 6. For Rnd
-    ''' 0.999 the result is Int(6.994) = 6. Randomize reseeds from the system timer on every call.
+    ''' 0.999 the result is Int(6.994) = 6. Randomize seeds from the system timer once, on the first
+    ''' roll.
     ''' </summary>
     Public Function RollDice() As Integer
-        Randomize()
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         Dim NumberRoll As Integer
         NumberRoll = Int((6 * Rnd()) + 1)
         Return NumberRoll
@@ -141,7 +143,7 @@ Partial Public Class Yatky_12DiceForm
     ''' Uses the same formula and range as RollDice.
     ''' </summary>
     Public Function RollDiceRed() As Integer
-        Randomize()
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         Dim NumberRoll As Integer
         NumberRoll = Int((6 * Rnd()) + 1)
         Return NumberRoll

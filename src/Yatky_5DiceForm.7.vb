@@ -126,10 +126,11 @@ Partial Public Class Yatky_5DiceForm
         End If
     End Sub
 
+    Private Shared diceSeeded As Boolean = False
     Public Function RollDice() As Integer
-        ' Randomize with no argument reseeds from the system timer on every roll, so the sequence
-        ' depends on when each call is made.
-        Randomize()
+        ' Randomize with no argument seeds from the system timer once, on the first roll, so the
+        ' sequence depends on when that roll is made.
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         ' Rnd returns a value in [0, 1), so 6 * Rnd() + 1 lies in [1, 7) and Int truncates it to 1
         ' through 6. For example, Rnd = 0.999 gives 6.994, which becomes 6.
         Dim dice_roll As Integer = Int((6 * Rnd()) + 1)

@@ -136,10 +136,11 @@ Partial Public Class Yatky_6DiceForm
         If Sound = 1 Then My.Computer.Audio.Play(My.Resources.reville, VB.AudioPlayMode.WaitToComplete)
     End Sub
 
+    Private Shared diceSeeded As Boolean = False
     Public Function RollDice() As Integer
 
-        ' Randomize reseeds from the system timer on every roll.
-        Randomize()
+        ' Randomize seeds from the system timer once, on the first roll.
+        If Not diceSeeded Then Randomize() : diceSeeded = True
         ' Rnd returns a value in [0, 1), so 6 * Rnd() + 1 lies in [1, 7) and Int yields 1 to 6.
         ' For example, Rnd = 0.99 gives 6.
         RollDice = CInt(Int((6 * Rnd()) + 1))
