@@ -244,6 +244,14 @@ Partial Public Class Dice10k_5DiceForm
 
             If R4 = 1 Then
 
+                If S4 > S1 Then
+                    Out1 = 1
+                End If
+
+                If S4 > S2 Then
+                    Out2 = 1
+                End If
+
                 If S4 > S3 Then
                     Out3 = 1
 
@@ -265,9 +273,9 @@ Partial Public Class Dice10k_5DiceForm
 
             If R4 > 1 Then
 
-                ' Any unequal pair among S1, S2 and S3 calls Winner. The tie checks below run only
-                ' when all three are equal.
-                If S1 <> S2 Or S1 <> S3 Or S2 <> S3 Then
+                ' Winner is called unless two of S1, S2 and S3 tie at the top. The tie checks below
+                ' then find that pair.
+                If Not ((S1 = S2 And S1 >= S3) Or (S1 = S3 And S1 >= S2) Or (S2 = S3 And S2 >= S1)) Then
                     Winner()
                     Return
                 End If
@@ -397,7 +405,7 @@ Partial Public Class Dice10k_5DiceForm
 
                 ' Tie checks come before the Winner check in this branch, so any equal pair listed
                 ' here ends in TiedGame.
-                If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Then
+                If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Or S3 = S4 Then
                     TiedGame()
                     Return
                 End If
@@ -501,7 +509,7 @@ Partial Public Class Dice10k_5DiceForm
         If S1 <> S2 And S1 <> S3 And S1 <> S4 And S1 <> S5 And S1 <> S6 _
             And S2 <> S3 And S2 <> S4 And S2 <> S5 And S2 <> S6 _
             And S3 <> S4 And S3 <> S5 And S3 <> S6 _
-            And S4 <> S5 And S4 <> S6 = True Then
+            And S4 <> S5 And S4 <> S6 And S5 <> S6 = True Then
             Winner()
             Return
         End If
