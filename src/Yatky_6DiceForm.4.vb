@@ -146,7 +146,7 @@ Partial Public Class Yatky_6DiceForm
             ' Taking one copy of the repeated value c3 away from the total leaves the sum of five
             ' different faces.
             c2 = (Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6 - c3)
-            If c2 = 10 Or c2 = 14 Then
+            If c2 = 10 Or (c2 = 14 And InStr(DiceRolled, "1") = 0) Then
                 DiceScore = 30
                 LSS = 30
             ElseIf c2 = 18 Then
@@ -205,11 +205,11 @@ Partial Public Class Yatky_6DiceForm
                     I = I + 1
                 End If
             Next
-            If I = 4 Then
+            If I <> 6 - H Then
                 Exit For
             End If
         Next
-        If I = 4 Then
+        If H = 7 Then
             c2 = (Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6)
         End If
         If c2 = 15 Or c2 = 20 Then
