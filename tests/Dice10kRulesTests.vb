@@ -102,6 +102,31 @@ Public Class Dice10kRulesTests
         f.Dispose()
     End Sub
 
+    ''' <summary>The last seat banks with a tie at the top: a play-off among the top seats, no winner yet.</summary>
+    <Theory>
+    <InlineData(1, "10500,10500,3000,5000")>
+    <InlineData(2, "10500,10500,3000,5000")>
+    <InlineData(1, "10200,3000,10500,10500,4000")>
+    <InlineData(2, "10200,3000,10500,10500,4000")>
+    <InlineData(1, "10100,2000,3000,4000,10500,10500")>
+    <InlineData(2, "10100,2000,3000,4000,10500,10500")>
+    Sub TieAtTheTopGoesToAPlayOff(button As Integer, scores As String)
+        Dim f = OpenWithTwoPlayers(button)
+        Dim s = scores.Split(","c).Select(Function(x) CInt(x)).ToArray()
+        Ctl(Of ToolStripMenuItem)(f, {"FourMenu", "FiveMenu", "SixMenu"}(s.Length - 4)).PerformClick()
+        Dim boxes = DismissMessageBoxes()
+        For i = 1 To s.Length
+            Bank(f, i, s(i - 1))
+        Next
+        boxes.Dispose()
+        Assert.Equal("Nerozhodná hra.", Ctl(Of Label)(f, "lblWinner").Text)
+        Assert.NotEqual("Hra končí.", Ctl(Of Label)(f, "lblPlayersTurn").Text)
+        For i = 1 To s.Length
+            Assert.Equal(If(s(i - 1) < s.Max(), 1, 0), CInt(GetField(f, "Out" & i)))
+        Next
+        f.Dispose()
+    End Sub
+
     <Theory>
     <InlineData(1)>
     <InlineData(2)>

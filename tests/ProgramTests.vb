@@ -60,6 +60,28 @@ Public Class ProgramTests
         menu.Close()
     End Sub
 
+    ''' <summary>Each die of a throw is independent of the one before it (chi-square over pairs of faces).</summary>
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(4)>
+    <InlineData(5)>
+    <InlineData(6)>
+    Sub DiceFollowingEachOtherAreIndependent(button As Integer)
+        Dim f = OpenGame(button)
+        Dim pairs(6, 6) As Integer, previous = CInt(Run(f, "RollDice"))
+        For i = 1 To 30000
+            Dim die = CInt(Run(f, "RollDice"))
+            pairs(previous, die) += 1
+            previous = die
+        Next
+        Dim expected = 30000 / 36
+        Dim chiSquare = Enumerable.Range(0, 36).Sum(Function(k) (pairs(k \ 6 + 1, k Mod 6 + 1) - expected) ^ 2 / expected)
+        Assert.True(chiSquare < 100, "chi-square " & chiSquare)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Sub Form2ListsUserSettings()
         Dim f As New Form2()

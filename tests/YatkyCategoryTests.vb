@@ -15,14 +15,18 @@ Public Class YatkyCategoryTests
     <InlineData(3, "Button5", "33355", "house", "25")>
     <InlineData(3, "Button5", "22334", "house", "0")>
     <InlineData(3, "Button6", "12346", "sstraight", "30")>
+    <InlineData(3, "Button6", "13466", "sstraight", "0")>
     <InlineData(3, "Button7", "23456", "straight", "40")>
+    <InlineData(3, "Button7", "12255", "straight", "0")>
     <InlineData(3, "Button7", "12346", "straight", "0")>
     <InlineData(3, "Button8", "12346", "chance", "16")>
     <InlineData(3, "Button9", "12346", "yatky", "0")>
     <InlineData(4, "Button1", "252160", "1pair", "16")>
     <InlineData(4, "Button3", "626610", "3kind", "21")>
     <InlineData(4, "Button5", "333550", "house", "25")>
+    <InlineData(4, "Button6", "134660", "sstraight", "0")>
     <InlineData(4, "Button7", "234560", "straight", "40")>
+    <InlineData(4, "Button7", "012255", "straight", "0")>
     <InlineData(4, "Button8", "123460", "chance", "16")>
     <InlineData(5, "Button1", "1234512666", "1pair", "36")>
     <InlineData(5, "Button1", "1234516666", "1pair", "0")>

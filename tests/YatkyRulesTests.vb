@@ -87,6 +87,15 @@ Public Class YatkyRulesTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Sub TwelveDiceJokerScoresTheDiceWhereNoFaceMatches()
+        Dim f = OpenAlone(6)
+        Roll(f, 6, 3, 3, 3, 3, 3, 3, 4, 4, 4, 4, 4, 4)
+        SetField(f, "Joker", 1)
+        Assert.Equal("42", Score(f, "Button5", "house"))
+        f.Dispose()
+    End Sub
+
     <Theory>
     <InlineData(3)>
     <InlineData(4)>
