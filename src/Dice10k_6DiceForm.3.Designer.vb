@@ -1,4 +1,0 @@
-Partial Class Dice10k_6DiceForm
-    Inherits System.Windows.Forms.Form
-
-End Class
